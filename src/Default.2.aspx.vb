@@ -18,4 +18,38 @@ Imports System.DirectoryServices.AccountManagement
 
 Partial Class _default
 
+    ''' <summary>
+    ''' The number of the signed-in user's outstanding handshake requests, for the page's script.
+    ''' </summary>
+    Protected Function QueryHandshakeRequests() As Integer
+        Using connection As DbConnection = OpenDatabase()
+            Return Convert.ToInt32(CreateCommand(connection, "SELECT COUNT(*) FROM HandshakeRequests WHERE UserID = @UserID").ExecuteScalar())
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' Opens the database that the connection string "Database" in web.config names, through the
+    ''' provider it names.
+    ''' </summary>
+    Private Shared Function OpenDatabase() As DbConnection
+        Dim settings As ConnectionStringSettings = ConfigurationManager.ConnectionStrings("Database")
+        Dim connection As DbConnection = DbProviderFactories.GetFactory(settings.ProviderName).CreateConnection()
+        connection.ConnectionString = settings.ConnectionString
+        connection.Open()
+        Return connection
+    End Function
+
+    ''' <summary>
+    ''' A command on the connection with the signed-in user's ID as its @UserID parameter.
+    ''' </summary>
+    Private Function CreateCommand(connection As DbConnection, sql As String) As DbCommand
+        Dim command As DbCommand = connection.CreateCommand()
+        command.CommandText = sql
+        Dim userID As DbParameter = command.CreateParameter()
+        userID.ParameterName = "@UserID"
+        userID.Value = If(Session("UserID"), DBNull.Value)
+        command.Parameters.Add(userID)
+        Return command
+    End Function
+
 End Class

@@ -8,6 +8,7 @@ Namespace ASP
     <System.Runtime.CompilerServices.CompilerGlobalScope()>
     Partial Public Class default_aspx
         Inherits Global._default
+        Implements System.Web.SessionState.IRequiresSessionState
 
         Private Shared __initialized As Boolean
         ''' <summary>

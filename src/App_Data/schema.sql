@@ -1,0 +1,4 @@
+CREATE TABLE HandshakeRequests (
+    HandshakeRequestID INTEGER NOT NULL PRIMARY KEY,
+    UserID NVARCHAR(255) NOT NULL
+);

@@ -1,0 +1,23 @@
+' Stand-in for Telerik's RadSearchBox: a text input with EmptyMessage as its placeholder and ToolTip
+' as its title.
+Public Class RadSearchBox
+    Inherits RadDataBoundControl
+
+    Public Property Filter As SearchBoxFilter
+    Public Property EnableAutoComplete As Boolean
+    Public Property OnClientSearch As String
+    Public Property EmptyMessage As String
+
+    Protected Overrides ReadOnly Property TagKey As HtmlTextWriterTag
+        Get
+            Return HtmlTextWriterTag.Input
+        End Get
+    End Property
+
+    Protected Overrides Sub AddAttributesToRender(writer As HtmlTextWriter)
+        MyBase.AddAttributesToRender(writer)
+        writer.AddAttribute(HtmlTextWriterAttribute.Type, "text")
+        writer.AddAttribute(HtmlTextWriterAttribute.Name, UniqueID)
+        writer.AddAttribute("placeholder", EmptyMessage)
+    End Sub
+End Class

@@ -335,7 +335,7 @@ Partial Public Class [_default]
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected WithEvents shell_frame As Global.System.Web.UI.HtmlControls.HtmlIframe
+    Protected WithEvents shell_frame As Global.HtmlIframe
     
     '''<summary>
     '''TrackCodeUsage3 control.

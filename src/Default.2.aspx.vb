@@ -27,6 +27,47 @@ Partial Class _default
         End Using
     End Function
 
+    Private Sub Page_Load(sender As Object, e As EventArgs) Handles Me.Load
+        BindNotifications()
+    End Sub
+
+    ''' <summary>
+    ''' Removes the signed-in user's notification whose ID the page's script put into NotificationID,
+    ''' or all of them for 0, and shows what is left.
+    ''' </summary>
+    Private Sub ProcessClearNotificationsButton_Click(sender As Object, e As EventArgs) Handles ProcessClearNotificationsButton.Click
+        Dim id As String = NotificationID.Text.Trim("'"c, """"c)
+        Using connection As DbConnection = OpenDatabase()
+            Dim command As DbCommand
+            If id = "0" Then
+                command = CreateCommand(connection, "DELETE FROM Notifications WHERE UserID = @UserID")
+            Else
+                command = CreateCommand(connection, "DELETE FROM Notifications WHERE UserID = @UserID AND NotificationID = @NotificationID")
+                Dim notification As DbParameter = command.CreateParameter()
+                notification.ParameterName = "@NotificationID"
+                notification.Value = id
+                command.Parameters.Add(notification)
+            End If
+            command.ExecuteNonQuery()
+        End Using
+        BindNotifications()
+    End Sub
+
+    ''' <summary>
+    ''' Lists the signed-in user's notifications and shows how many there are.
+    ''' </summary>
+    Private Sub BindNotifications()
+        Dim notifications As New DataTable()
+        Using connection As DbConnection = OpenDatabase()
+            Using reader As DbDataReader = CreateCommand(connection, "SELECT NotificationID, NotificationImage, Notification, NotificationType FROM Notifications WHERE UserID = @UserID ORDER BY NotificationID").ExecuteReader()
+                notifications.Load(reader)
+            End Using
+        End Using
+        NotificationsListView.DataSource = notifications
+        NotificationsListView.DataBind()
+        NotificationCount.InnerText = notifications.Rows.Count.ToString()
+    End Sub
+
     ''' <summary>
     ''' Opens the database that the connection string "Database" in web.config names, through the
     ''' provider it names.

@@ -50,6 +50,20 @@ Public Class Site
         Return response.Content.ReadAsStringAsync().Result
     End Function
 
+    ''' <summary>
+    ''' Posts the page's form back as its script would: its own hidden fields, with the given fields
+    ''' set.
+    ''' </summary>
+    Public Shared Function PostBack(client As HttpClient, page As String, fields As Dictionary(Of String, String)) As String
+        Dim form As Dictionary(Of String, String) = Regex.Matches(page, "<input type=""hidden"" name=""([^""]+)"" id=""[^""]+"" value=""([^""]*)"" />").Cast(Of Match)().ToDictionary(Function(m) m.Groups(1).Value, Function(m) WebUtility.HtmlDecode(m.Groups(2).Value))
+        For Each field As KeyValuePair(Of String, String) In fields
+            form(field.Key) = field.Value
+        Next
+        Dim response As HttpResponseMessage = client.PostAsync(Url("Default.aspx"), New FormUrlEncodedContent(form)).Result
+        Assert.Equal(HttpStatusCode.OK, response.StatusCode)
+        Return response.Content.ReadAsStringAsync().Result
+    End Function
+
     ''' <summary>The page's head script (index 0) and body script (index 1).</summary>
     Public Shared Function Scripts(page As String) As String()
         Dim found = Regex.Matches(page, "<script type=""text/javascript"">(.*?)</script>", RegexOptions.Singleline).Cast(Of Match)().Select(Function(m) m.Groups(1).Value)

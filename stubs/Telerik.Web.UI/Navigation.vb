@@ -1,5 +1,5 @@
 ' Stand-in for Telerik's RadMenu and RadTabStrip with their items and collections: plain HTML lists
-' under the controls' IDs.
+' under the controls' IDs, with client objects for the menu and tab strip (ClientObjects.vb).
 
 ' The items of a menu, menu item or tab strip are child controls of their owner, so the controls
 ' instantiated from an item's template are real controls in the page.
@@ -83,13 +83,18 @@ Public Class RadMenu
         End Get
     End Property
 
+    Protected Overrides Sub OnPreRender(e As EventArgs)
+        MyBase.OnPreRender(e)
+        ClientObjects.Register(Me, "null")
+    End Sub
+
     Protected Overrides Sub RenderContents(writer As HtmlTextWriter)
         Items.Render(writer, False)
     End Sub
 End Class
 
-' A menu item: its image, the content of its template, and its child items in a group that is
-' shown while the pointer is over the item.
+' A menu item: its image and the content of its template, with the item's attributes, then its child
+' items in a group beside them, shown while the pointer is over the item.
 Public Class RadMenuItem
     Inherits ControlItem
 
@@ -105,7 +110,7 @@ Public Class RadMenuItem
 
     Protected Overrides ReadOnly Property TagKey As HtmlTextWriterTag
         Get
-            Return HtmlTextWriterTag.Li
+            Return HtmlTextWriterTag.Div
         End Get
     End Property
 
@@ -124,7 +129,13 @@ Public Class RadMenuItem
         For Each child As Control In Controls
             If Not TypeOf child Is RadMenuItem Then child.RenderControl(writer)
         Next
+    End Sub
+
+    Protected Overrides Sub Render(writer As HtmlTextWriter)
+        writer.RenderBeginTag(HtmlTextWriterTag.Li)
+        MyBase.Render(writer)
         If Items.Any() Then Items.Render(writer, True)
+        writer.RenderEndTag()
     End Sub
 End Class
 
@@ -146,6 +157,11 @@ Public Class RadTabStrip
             Return HtmlTextWriterTag.Div
         End Get
     End Property
+
+    Protected Overrides Sub OnPreRender(e As EventArgs)
+        MyBase.OnPreRender(e)
+        ClientObjects.Register(Me, ClientObjects.Handler("onClientTabSelected", OnClientTabSelected))
+    End Sub
 
     Protected Overrides Sub RenderContents(writer As HtmlTextWriter)
         Tabs.Render(writer, False)

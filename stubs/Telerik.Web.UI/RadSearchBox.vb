@@ -1,5 +1,5 @@
 ' Stand-in for Telerik's RadSearchBox: a text input with EmptyMessage as its placeholder and ToolTip
-' as its title.
+' as its title, and its client object (ClientObjects.vb).
 Public Class RadSearchBox
     Inherits RadDataBoundControl
 
@@ -13,6 +13,11 @@ Public Class RadSearchBox
             Return HtmlTextWriterTag.Input
         End Get
     End Property
+
+    Protected Overrides Sub OnPreRender(e As EventArgs)
+        MyBase.OnPreRender(e)
+        ClientObjects.Register(Me, ClientObjects.Handler("onClientSearch", OnClientSearch))
+    End Sub
 
     Protected Overrides Sub AddAttributesToRender(writer As HtmlTextWriter)
         MyBase.AddAttributesToRender(writer)

@@ -11,8 +11,13 @@ Public Class RadScriptManager
     Inherits ScriptManager
 End Class
 
+' A div, unless a control says otherwise.
 Public Class RadDataBoundControl
     Inherits WebControl
+
+    Public Sub New()
+        MyBase.New(HtmlTextWriterTag.Div)
+    End Sub
 
     Public Property Skin As String
 End Class

@@ -77,12 +77,6 @@ Public Class RadMenu
     Public Property EnableImagePreloading As Boolean
     Public Property ClickToOpen As Boolean
 
-    Protected Overrides ReadOnly Property TagKey As HtmlTextWriterTag
-        Get
-            Return HtmlTextWriterTag.Div
-        End Get
-    End Property
-
     Protected Overrides Sub OnPreRender(e As EventArgs)
         MyBase.OnPreRender(e)
         ClientObjects.Register(Me, "null")
@@ -151,12 +145,6 @@ Public Class RadTabStrip
     Public Property SelectedIndex As Integer
     Public Property CausesValidation As Boolean
     Public Property OnClientTabSelected As String
-
-    Protected Overrides ReadOnly Property TagKey As HtmlTextWriterTag
-        Get
-            Return HtmlTextWriterTag.Div
-        End Get
-    End Property
 
     Protected Overrides Sub OnPreRender(e As EventArgs)
         MyBase.OnPreRender(e)

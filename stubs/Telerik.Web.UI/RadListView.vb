@@ -8,12 +8,6 @@ Public Class RadListView
     Public Property AllowPaging As Boolean
     Public Property DataSource As Object
 
-    Protected Overrides ReadOnly Property TagKey As HtmlTextWriterTag
-        Get
-            Return HtmlTextWriterTag.Div
-        End Get
-    End Property
-
     Public Overrides Sub DataBind()
         Controls.Clear()
         Dim data As Object = DataSource

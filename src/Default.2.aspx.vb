@@ -27,13 +27,9 @@ Partial Class _default
         End Using
     End Function
 
-    Private Sub Page_Load(sender As Object, e As EventArgs) Handles Me.Load
-        BindNotifications()
-    End Sub
-
     ''' <summary>
     ''' Removes the signed-in user's notification whose ID the page's script put into NotificationID,
-    ''' or all of them for 0, and shows what is left.
+    ''' or all of them for 0.
     ''' </summary>
     Private Sub ProcessClearNotificationsButton_Click(sender As Object, e As EventArgs) Handles ProcessClearNotificationsButton.Click
         Dim id As String = NotificationID.Text.Trim("'"c, """"c)
@@ -50,13 +46,13 @@ Partial Class _default
             End If
             command.ExecuteNonQuery()
         End Using
-        BindNotifications()
     End Sub
 
     ''' <summary>
-    ''' Lists the signed-in user's notifications and shows how many there are.
+    ''' Lists the signed-in user's notifications and shows how many there are, once the postback's
+    ''' events have run.
     ''' </summary>
-    Private Sub BindNotifications()
+    Private Sub Page_PreRender(sender As Object, e As EventArgs) Handles Me.PreRender
         Dim notifications As New DataTable()
         Using connection As DbConnection = OpenDatabase()
             Using reader As DbDataReader = CreateCommand(connection, "SELECT NotificationID, NotificationImage, Notification, NotificationType FROM Notifications WHERE UserID = @UserID ORDER BY NotificationID").ExecuteReader()

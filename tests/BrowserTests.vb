@@ -1,6 +1,7 @@
 Imports OpenQA.Selenium
 Imports OpenQA.Selenium.Chrome
 Imports OpenQA.Selenium.Interactions
+Imports OpenQA.Selenium.Support.UI
 
 ''' <summary>The page in headless Chromium, signed in through the sign-in stand-in.</summary>
 <Collection("Site")>
@@ -26,6 +27,23 @@ Public Class BrowserTests
     ''' </summary>
     Private Sub Press(element As IWebElement)
         browser.ExecuteScript("arguments[0].click();", element)
+    End Sub
+
+    ''' <summary>
+    ''' Clicks a control that posts the form back, then waits until the postback's page has replaced
+    ''' this one: until the clicked element has gone stale.
+    ''' </summary>
+    Private Sub ClickAndWaitForPostBack(element As IWebElement)
+        element.Click()
+        Dim wait As New WebDriverWait(browser, TimeSpan.FromSeconds(30))
+        wait.Until(Function(driver)
+                       Try
+                           element.GetAttribute("id")
+                           Return False
+                       Catch ex As StaleElementReferenceException
+                           Return True
+                       End Try
+                   End Function)
     End Sub
 
     Private Sub AssertNoScriptError()
@@ -80,10 +98,10 @@ Public Class BrowserTests
         Dim owner As String = Site.NewUser()
         Site.Sql($"INSERT INTO Notifications (NotificationID, UserID, NotificationImage, Notification, NotificationType) VALUES ({first}, '{owner}', '/images/a.png', 'First', 'A'), ({first + 1}, '{owner}', '/images/b.png', 'Second', 'B'), ({first + 2}, '{owner}', '/images/c.png', 'Third', 'C');")
         browser.Navigate().GoToUrl(Site.Url("SignIn.ashx?UserID=" & owner))
-        browser.FindElements(By.CssSelector("input[title='Click to clear notification']")).First().Click()
+        ClickAndWaitForPostBack(browser.FindElements(By.CssSelector("input[title='Click to clear notification']")).First())
         Assert.Equal("2", browser.FindElement(By.Id("NotificationCount")).Text)
         Assert.DoesNotContain("First", browser.FindElement(By.Id("NotificationsListView")).Text)
-        browser.FindElement(By.Id("ClearAllButton")).Click()
+        ClickAndWaitForPostBack(browser.FindElement(By.Id("ClearAllButton")))
         Assert.Equal("0", browser.FindElement(By.Id("NotificationCount")).Text)
         Assert.Empty(browser.FindElements(By.ClassName("NotificationRow")))
         AssertNoScriptError()

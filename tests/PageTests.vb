@@ -60,8 +60,8 @@ Public Class PageTests
     <Fact>
     Public Sub QueryValuesAreEncodedAndMarkupIsRefused()
         Dim client = Site.SignIn("UserID=" & Site.NewUser())
-        Dim head As String = Site.Scripts(Site.GetPage(client, "?ViewPassword=" & Uri.EscapeDataString("x' ""y"" & z> < 1") & "&HandshakeRequestID=" & Uri.EscapeDataString("1'; alert(""x""); //\")))(0)
-        Assert.Contains("var viewPasswordLink = 'x&#39; &quot;y&quot; &amp; z&gt; &lt; 1';", head)
+        Dim head As String = Site.Scripts(Site.GetPage(client, "?ViewPassword=" & Uri.EscapeDataString("x' ""y"" > < 1\") & "&ViewPasswordList=" & Uri.EscapeDataString(";alert(1)//") & "&HandshakeRequestID=" & Uri.EscapeDataString("1'; alert(""x""); //\")))(0)
+        Assert.Matches("var viewPasswordLink = 'x\\u0027 \\""y\\"" \\u003e \\u003c 1\\\\';\s+var viewPasswordListLink = ';alert\(1\)//';", head)
         Assert.Contains("var intHandshakeRequestID = '1\u0027; alert(\""x\""); //\\';", head)
         ' The page validates its input: markup in the query string is refused.
         Assert.Equal(HttpStatusCode.InternalServerError, client.GetAsync(Site.Url("Default.aspx?ViewPassword=%3Cb%3Ex%3C/b%3E")).Result.StatusCode)

@@ -32,13 +32,13 @@ __w.Write("';
                         var intHandshakeRequestID = '")
 __w.Write(System.Web.HttpUtility.JavaScriptStringEncode(Request.QueryString("HandshakeRequestID")))
 Me.WriteUTF8ResourceString(__w, 3915, 1387, true)
-__w.Write(Server.HtmlEncode(Request.QueryString("ViewPassword")))
+__w.Write(System.Web.HttpUtility.JavaScriptStringEncode(Request.QueryString("ViewPassword")))
 __w.Write("';
                         var viewPasswordListLink = '")
-__w.Write(Server.HtmlEncode(Request.QueryString("ViewPasswordList")))
+__w.Write(System.Web.HttpUtility.JavaScriptStringEncode(Request.QueryString("ViewPasswordList")))
 __w.Write("';
                         var viewFolderLink = '")
-__w.Write(Server.HtmlEncode(Request.QueryString("ViewFolder")))
+__w.Write(System.Web.HttpUtility.JavaScriptStringEncode(Request.QueryString("ViewFolder")))
 Me.WriteUTF8ResourceString(__w, 5302, 361, true)
 __w.Write(System.Web.HttpUtility.JavaScriptStringEncode(Request.QueryString.ToString()))
 Me.WriteUTF8ResourceString(__w, 5663, 6079, true)

@@ -71,7 +71,7 @@ Public Class PageTests
     Public Sub PreferencesHiddenIsWrittenExceptForEmergencyAccess()
         Assert.Contains("var PreferencesHidden = 'True';", Site.Scripts(Site.GetPage(Site.SignIn("UserID=" & Site.NewUser() & "&PreferencesHidden=True")))(1))
         ' The emergency-access user, as the body script's render method names it.
-        Dim emergencyAccess As String = Regex.Match(IO.File.ReadAllText(Path.Combine(Site.Root, "src", "ASP", "Default.2.aspx.designer.vb")), "Session\(""UserID""\) <> ""([^""]+)""").Groups(1).Value
+        Dim emergencyAccess As String = Regex.Match(IO.File.ReadAllText(Path.Combine(Site.Root, "src", "ASP", "default_aspx.ControlTree.vb")), "Session\(""UserID""\) <> ""([^""]+)""").Groups(1).Value
         Dim body As String = Site.Scripts(Site.GetPage(Site.SignIn("UserID=" & Uri.EscapeDataString(emergencyAccess) & "&PreferencesHidden=True")))(1)
         Assert.DoesNotContain("PreferencesHidden", body)
     End Sub

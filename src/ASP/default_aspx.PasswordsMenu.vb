@@ -8,21 +8,12 @@ Partial Public Class default_aspx
     ''' </summary>
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control108() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                                                                Add Private Password List" & vbCrLf & "                                                            ")
-        Dim page As default_aspx = Me
-        Dim args(4) As Object
-        args(0) = literal
-        args(1) = Nothing
-        args(2) = 85471
-        args(3) = 153
-        args(4) = True
         ' The five-slot array passed to __PageInspector_SetTraceData holds the control first and
         ' Nothing second. Across this file the last slot is True for literals and False for links,
         ' menu items, the menu and the container.
-        page.__PageInspector_SetTraceData(args)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 85471, 153, True})
+        Return literal
     End Function
 
     ''' <summary>
@@ -31,7 +22,6 @@ Partial Public Class default_aspx
     ''' </summary>
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control107() As System.Web.UI.WebControls.LinkButton
-        Dim result As System.Web.UI.WebControls.LinkButton
         Dim button As System.Web.UI.WebControls.LinkButton = New System.Web.UI.WebControls.LinkButton()
         button.TemplateControl = Me
         ' The stylesheet skin is applied before the explicit properties below, so ID, CssClass,
@@ -57,16 +47,8 @@ Partial Public Class default_aspx
         ' The caption literal becomes the link's only child, so it renders as the link text. The
         ' surrounding line breaks and indentation are whitespace that the browser collapses.
         parser.AddParsedSubObject(literal)
-        Dim page As default_aspx = Me
-        Dim args(4) As Object
-        args(0) = button
-        args(1) = Nothing
-        args(2) = 85226
-        args(3) = 415
-        args(4) = False
-        page.__PageInspector_SetTraceData(args)
-        result = button
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {button, Nothing, 85226, 415, False})
+        Return button
     End Function
 
     ''' <summary>
@@ -74,40 +56,21 @@ Partial Public Class default_aspx
     ''' </summary>
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control109() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                                                                                                                        " & vbCrLf & "                                                            ")
         literal.TemplateControl = Me
-        Dim page As default_aspx = Me
-        Dim args(4) As Object
-        args(0) = literal
-        args(1) = Nothing
-        args(2) = 85641
-        args(3) = 184
-        args(4) = True
-        page.__PageInspector_SetTraceData(args)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 85641, 184, True})
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control111() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                                                                Add Shared Password List" & vbCrLf & "                                                            ")
-        Dim page As default_aspx = Me
-        Dim args(4) As Object
-        args(0) = literal
-        args(1) = Nothing
-        args(2) = 86062
-        args(3) = 152
-        args(4) = True
-        page.__PageInspector_SetTraceData(args)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 86062, 152, True})
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control110() As System.Web.UI.WebControls.LinkButton
-        Dim result As System.Web.UI.WebControls.LinkButton
         Dim button As System.Web.UI.WebControls.LinkButton = New System.Web.UI.WebControls.LinkButton()
         button.TemplateControl = Me
         button.ApplyStyleSheetSkin(Me)
@@ -119,54 +82,27 @@ Partial Public Class default_aspx
         Dim literal As System.Web.UI.LiteralControl = __BuildControl__control111()
         Dim parser As System.Web.UI.IParserAccessor = button
         parser.AddParsedSubObject(literal)
-        Dim page As default_aspx = Me
-        Dim args(4) As Object
-        args(0) = button
-        args(1) = Nothing
-        args(2) = 85825
-        args(3) = 406
-        args(4) = False
-        page.__PageInspector_SetTraceData(args)
-        result = button
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {button, Nothing, 85825, 406, False})
+        Return button
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control112() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                                                            " & vbCrLf & "                                                            ")
         literal.TemplateControl = Me
-        Dim page As default_aspx = Me
-        Dim args(4) As Object
-        args(0) = literal
-        args(1) = Nothing
-        args(2) = 86231
-        args(3) = 124
-        args(4) = True
-        page.__PageInspector_SetTraceData(args)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 86231, 124, True})
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control114() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                                                                Administer Bulk Permissions" & vbCrLf & "                                                            ")
-        Dim page As default_aspx = Me
-        Dim args(4) As Object
-        args(0) = literal
-        args(1) = Nothing
-        args(2) = 86595
-        args(3) = 155
-        args(4) = True
-        page.__PageInspector_SetTraceData(args)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 86595, 155, True})
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control113() As System.Web.UI.WebControls.LinkButton
-        Dim result As System.Web.UI.WebControls.LinkButton
         Dim button As System.Web.UI.WebControls.LinkButton = New System.Web.UI.WebControls.LinkButton()
         button.TemplateControl = Me
         button.ApplyStyleSheetSkin(Me)
@@ -178,54 +114,27 @@ Partial Public Class default_aspx
         Dim literal As System.Web.UI.LiteralControl = __BuildControl__control114()
         Dim parser As System.Web.UI.IParserAccessor = button
         parser.AddParsedSubObject(literal)
-        Dim page As default_aspx = Me
-        Dim args(4) As Object
-        args(0) = button
-        args(1) = Nothing
-        args(2) = 86355
-        args(3) = 412
-        args(4) = False
-        page.__PageInspector_SetTraceData(args)
-        result = button
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {button, Nothing, 86355, 412, False})
+        Return button
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control115() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                                                            " & vbCrLf & "                                                            ")
         literal.TemplateControl = Me
-        Dim page As default_aspx = Me
-        Dim args(4) As Object
-        args(0) = literal
-        args(1) = Nothing
-        args(2) = 86767
-        args(3) = 124
-        args(4) = True
-        page.__PageInspector_SetTraceData(args)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 86767, 124, True})
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control117() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                                                                Expiring Passwords Calendar" & vbCrLf & "                                                            ")
-        Dim page As default_aspx = Me
-        Dim args(4) As Object
-        args(0) = literal
-        args(1) = Nothing
-        args(2) = 87132
-        args(3) = 155
-        args(4) = True
-        page.__PageInspector_SetTraceData(args)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 87132, 155, True})
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control116() As System.Web.UI.WebControls.LinkButton
-        Dim result As System.Web.UI.WebControls.LinkButton
         Dim button As System.Web.UI.WebControls.LinkButton = New System.Web.UI.WebControls.LinkButton()
         button.TemplateControl = Me
         button.ApplyStyleSheetSkin(Me)
@@ -237,54 +146,27 @@ Partial Public Class default_aspx
         Dim literal As System.Web.UI.LiteralControl = __BuildControl__control117()
         Dim parser As System.Web.UI.IParserAccessor = button
         parser.AddParsedSubObject(literal)
-        Dim page As default_aspx = Me
-        Dim args(4) As Object
-        args(0) = button
-        args(1) = Nothing
-        args(2) = 86891
-        args(3) = 413
-        args(4) = False
-        page.__PageInspector_SetTraceData(args)
-        result = button
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {button, Nothing, 86891, 413, False})
+        Return button
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control118() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                                                            " & vbCrLf & "                                                            ")
         literal.TemplateControl = Me
-        Dim page As default_aspx = Me
-        Dim args(4) As Object
-        args(0) = literal
-        args(1) = Nothing
-        args(2) = 87304
-        args(3) = 124
-        args(4) = True
-        page.__PageInspector_SetTraceData(args)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 87304, 124, True})
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control120() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                                                                Password List Templates" & vbCrLf & "                                                            ")
-        Dim page As default_aspx = Me
-        Dim args(4) As Object
-        args(0) = literal
-        args(1) = Nothing
-        args(2) = 87658
-        args(3) = 151
-        args(4) = True
-        page.__PageInspector_SetTraceData(args)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 87658, 151, True})
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control119() As System.Web.UI.WebControls.LinkButton
-        Dim result As System.Web.UI.WebControls.LinkButton
         Dim button As System.Web.UI.WebControls.LinkButton = New System.Web.UI.WebControls.LinkButton()
         button.TemplateControl = Me
         button.ApplyStyleSheetSkin(Me)
@@ -296,54 +178,27 @@ Partial Public Class default_aspx
         Dim literal As System.Web.UI.LiteralControl = __BuildControl__control120()
         Dim parser As System.Web.UI.IParserAccessor = button
         parser.AddParsedSubObject(literal)
-        Dim page As default_aspx = Me
-        Dim args(4) As Object
-        args(0) = button
-        args(1) = Nothing
-        args(2) = 87428
-        args(3) = 398
-        args(4) = False
-        page.__PageInspector_SetTraceData(args)
-        result = button
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {button, Nothing, 87428, 398, False})
+        Return button
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control121() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                                                            " & vbCrLf & "                                                            ")
         literal.TemplateControl = Me
-        Dim page As default_aspx = Me
-        Dim args(4) As Object
-        args(0) = literal
-        args(1) = Nothing
-        args(2) = 87826
-        args(3) = 124
-        args(4) = True
-        page.__PageInspector_SetTraceData(args)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 87826, 124, True})
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control123() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                                                                Request Access to Password Lists" & vbCrLf & "                                                            ")
-        Dim page As default_aspx = Me
-        Dim args(4) As Object
-        args(0) = literal
-        args(1) = Nothing
-        args(2) = 88206
-        args(3) = 160
-        args(4) = True
-        page.__PageInspector_SetTraceData(args)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 88206, 160, True})
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control122() As System.Web.UI.WebControls.LinkButton
-        Dim result As System.Web.UI.WebControls.LinkButton
         Dim button As System.Web.UI.WebControls.LinkButton = New System.Web.UI.WebControls.LinkButton()
         button.TemplateControl = Me
         button.ApplyStyleSheetSkin(Me)
@@ -355,54 +210,27 @@ Partial Public Class default_aspx
         Dim literal As System.Web.UI.LiteralControl = __BuildControl__control123()
         Dim parser As System.Web.UI.IParserAccessor = button
         parser.AddParsedSubObject(literal)
-        Dim page As default_aspx = Me
-        Dim args(4) As Object
-        args(0) = button
-        args(1) = Nothing
-        args(2) = 87950
-        args(3) = 433
-        args(4) = False
-        page.__PageInspector_SetTraceData(args)
-        result = button
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {button, Nothing, 87950, 433, False})
+        Return button
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control124() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                                                            " & vbCrLf & "                                                            ")
         literal.TemplateControl = Me
-        Dim page As default_aspx = Me
-        Dim args(4) As Object
-        args(0) = literal
-        args(1) = Nothing
-        args(2) = 88383
-        args(3) = 124
-        args(4) = True
-        page.__PageInspector_SetTraceData(args)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 88383, 124, True})
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control126() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                                                                Request Access to Passwords" & vbCrLf & "                                                            ")
-        Dim page As default_aspx = Me
-        Dim args(4) As Object
-        args(0) = literal
-        args(1) = Nothing
-        args(2) = 88754
-        args(3) = 155
-        args(4) = True
-        page.__PageInspector_SetTraceData(args)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 88754, 155, True})
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control125() As System.Web.UI.WebControls.LinkButton
-        Dim result As System.Web.UI.WebControls.LinkButton
         Dim button As System.Web.UI.WebControls.LinkButton = New System.Web.UI.WebControls.LinkButton()
         button.TemplateControl = Me
         button.ApplyStyleSheetSkin(Me)
@@ -414,54 +242,27 @@ Partial Public Class default_aspx
         Dim literal As System.Web.UI.LiteralControl = __BuildControl__control126()
         Dim parser As System.Web.UI.IParserAccessor = button
         parser.AddParsedSubObject(literal)
-        Dim page As default_aspx = Me
-        Dim args(4) As Object
-        args(0) = button
-        args(1) = Nothing
-        args(2) = 88507
-        args(3) = 419
-        args(4) = False
-        page.__PageInspector_SetTraceData(args)
-        result = button
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {button, Nothing, 88507, 419, False})
+        Return button
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control127() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                                                            " & vbCrLf & "                                                            ")
         literal.TemplateControl = Me
-        Dim page As default_aspx = Me
-        Dim args(4) As Object
-        args(0) = literal
-        args(1) = Nothing
-        args(2) = 88926
-        args(3) = 124
-        args(4) = True
-        page.__PageInspector_SetTraceData(args)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 88926, 124, True})
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control129() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                                                                Toggle All Password List Visibility" & vbCrLf & "                                                            ")
-        Dim page As default_aspx = Me
-        Dim args(4) As Object
-        args(0) = literal
-        args(1) = Nothing
-        args(2) = 89289
-        args(3) = 163
-        args(4) = True
-        page.__PageInspector_SetTraceData(args)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 89289, 163, True})
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control128() As System.Web.UI.WebControls.LinkButton
-        Dim result As System.Web.UI.WebControls.LinkButton
         Dim button As System.Web.UI.WebControls.LinkButton = New System.Web.UI.WebControls.LinkButton()
         button.TemplateControl = Me
         button.ApplyStyleSheetSkin(Me)
@@ -473,33 +274,16 @@ Partial Public Class default_aspx
         Dim literal As System.Web.UI.LiteralControl = __BuildControl__control129()
         Dim parser As System.Web.UI.IParserAccessor = button
         parser.AddParsedSubObject(literal)
-        Dim page As default_aspx = Me
-        Dim args(4) As Object
-        args(0) = button
-        args(1) = Nothing
-        args(2) = 89050
-        args(3) = 419
-        args(4) = False
-        page.__PageInspector_SetTraceData(args)
-        result = button
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {button, Nothing, 89050, 419, False})
+        Return button
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control130() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                                                        ")
         literal.TemplateControl = Me
-        Dim page As default_aspx = Me
-        Dim args(4) As Object
-        args(0) = literal
-        args(1) = Nothing
-        args(2) = 89469
-        args(3) = 58
-        args(4) = True
-        page.__PageInspector_SetTraceData(args)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 89469, 58, True})
+        Return literal
     End Function
 
     ''' <summary>
@@ -508,70 +292,31 @@ Partial Public Class default_aspx
     ''' </summary>
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Sub __BuildControl__control99(ByVal __ctrl As System.Web.UI.Control)
-        Dim literal100 As System.Web.UI.LiteralControl = __BuildControl__control100()
-        Dim button113 As System.Web.UI.WebControls.LinkButton
-        Dim literal115 As System.Web.UI.LiteralControl
-        Dim button116 As System.Web.UI.WebControls.LinkButton
-        Dim literal118 As System.Web.UI.LiteralControl
-        Dim button119 As System.Web.UI.WebControls.LinkButton
-        Dim literal121 As System.Web.UI.LiteralControl
-        Dim button122 As System.Web.UI.WebControls.LinkButton
-        Dim literal124 As System.Web.UI.LiteralControl
-        Dim button125 As System.Web.UI.WebControls.LinkButton
-        Dim literal127 As System.Web.UI.LiteralControl
-        Dim button101, button128 As System.Web.UI.WebControls.LinkButton
-        Dim literal130, literal103 As System.Web.UI.LiteralControl
-        Dim button104 As System.Web.UI.WebControls.LinkButton
-        Dim literal106 As System.Web.UI.LiteralControl
-        Dim button107 As System.Web.UI.WebControls.LinkButton
-        Dim literal109 As System.Web.UI.LiteralControl
-        Dim button110 As System.Web.UI.WebControls.LinkButton
-        Dim literal112 As System.Web.UI.LiteralControl
         ' The order of the AddParsedSubObject calls is the on-page order of the pop-out entries,
         ' so reordering these pairs reorders the menu. Each link is followed by a whitespace
-        ' literal, and literal130 closes the list.
+        ' literal, and the one from __BuildControl__control130 closes the list.
         Dim parser As System.Web.UI.IParserAccessor = __ctrl
-        parser.AddParsedSubObject(literal100)
-        button101 = __BuildControl__control101()
-        parser.AddParsedSubObject(button101)
-        literal103 = __BuildControl__control103()
-        parser.AddParsedSubObject(literal103)
-        button104 = __BuildControl__control104()
-        parser.AddParsedSubObject(button104)
-        literal106 = __BuildControl__control106()
-        parser.AddParsedSubObject(literal106)
-        button107 = __BuildControl__control107()
-        parser.AddParsedSubObject(button107)
-        literal109 = __BuildControl__control109()
-        parser.AddParsedSubObject(literal109)
-        button110 = __BuildControl__control110()
-        parser.AddParsedSubObject(button110)
-        literal112 = __BuildControl__control112()
-        parser.AddParsedSubObject(literal112)
-        button113 = __BuildControl__control113()
-        parser.AddParsedSubObject(button113)
-        literal115 = __BuildControl__control115()
-        parser.AddParsedSubObject(literal115)
-        button116 = __BuildControl__control116()
-        parser.AddParsedSubObject(button116)
-        literal118 = __BuildControl__control118()
-        parser.AddParsedSubObject(literal118)
-        button119 = __BuildControl__control119()
-        parser.AddParsedSubObject(button119)
-        literal121 = __BuildControl__control121()
-        parser.AddParsedSubObject(literal121)
-        button122 = __BuildControl__control122()
-        parser.AddParsedSubObject(button122)
-        literal124 = __BuildControl__control124()
-        parser.AddParsedSubObject(literal124)
-        button125 = __BuildControl__control125()
-        parser.AddParsedSubObject(button125)
-        literal127 = __BuildControl__control127()
-        parser.AddParsedSubObject(literal127)
-        button128 = __BuildControl__control128()
-        parser.AddParsedSubObject(button128)
-        literal130 = __BuildControl__control130()
-        parser.AddParsedSubObject(literal130)
+        parser.AddParsedSubObject(__BuildControl__control100())
+        parser.AddParsedSubObject(__BuildControl__control101())
+        parser.AddParsedSubObject(__BuildControl__control103())
+        parser.AddParsedSubObject(__BuildControl__control104())
+        parser.AddParsedSubObject(__BuildControl__control106())
+        parser.AddParsedSubObject(__BuildControl__control107())
+        parser.AddParsedSubObject(__BuildControl__control109())
+        parser.AddParsedSubObject(__BuildControl__control110())
+        parser.AddParsedSubObject(__BuildControl__control112())
+        parser.AddParsedSubObject(__BuildControl__control113())
+        parser.AddParsedSubObject(__BuildControl__control115())
+        parser.AddParsedSubObject(__BuildControl__control116())
+        parser.AddParsedSubObject(__BuildControl__control118())
+        parser.AddParsedSubObject(__BuildControl__control119())
+        parser.AddParsedSubObject(__BuildControl__control121())
+        parser.AddParsedSubObject(__BuildControl__control122())
+        parser.AddParsedSubObject(__BuildControl__control124())
+        parser.AddParsedSubObject(__BuildControl__control125())
+        parser.AddParsedSubObject(__BuildControl__control127())
+        parser.AddParsedSubObject(__BuildControl__control128())
+        parser.AddParsedSubObject(__BuildControl__control130())
     End Sub
 
     ''' <summary>
@@ -580,31 +325,20 @@ Partial Public Class default_aspx
     ''' </summary>
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control98() As Telerik.Web.UI.RadMenuItem
-        Dim result As Telerik.Web.UI.RadMenuItem
         Dim item As Telerik.Web.UI.RadMenuItem = New Telerik.Web.UI.RadMenuItem()
         item.ApplyStyleSheetSkin(Me)
         ' The template is stored as a delegate and not built here. __BuildControl__control99 runs
         ' later, each time the menu instantiates this item's template into a container. Every run
         ' creates new link and literal instances, so no control is shared between instantiations.
         item.ItemTemplate = New System.Web.UI.CompiledTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf __BuildControl__control99))
-        Dim widthItem As Telerik.Web.UI.RadMenuItem = item
         ' The 260 px width is for the templated item that holds every link, far wider than the 36
         ' px top-level icon it opens from.
-        Dim width As System.Web.UI.WebControls.Unit = New System.Web.UI.WebControls.Unit(260.0, System.Web.UI.WebControls.UnitType.Pixel)
-        widthItem.Width = width
+        item.Width = New System.Web.UI.WebControls.Unit(260.0, System.Web.UI.WebControls.UnitType.Pixel)
         ' This Value differs from the parent item's Value of "Passwords", which keeps the two
         ' items apart when looked up by value.
         item.Value = "PasswordsTemplate"
-        Dim page As default_aspx = Me
-        Dim args(4) As Object
-        args(0) = item
-        args(1) = Nothing
-        args(2) = 83618
-        args(3) = 6000
-        args(4) = False
-        page.__PageInspector_SetTraceData(args)
-        result = item
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 83618, 6000, False})
+        Return item
     End Function
 
     ''' <summary>
@@ -623,7 +357,6 @@ Partial Public Class default_aspx
     ''' </summary>
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control95() As Telerik.Web.UI.RadMenuItem
-        Dim result As Telerik.Web.UI.RadMenuItem
         Dim item As Telerik.Web.UI.RadMenuItem = New Telerik.Web.UI.RadMenuItem()
         item.ApplyStyleSheetSkin(Me)
         item.Value = "Passwords"
@@ -631,12 +364,8 @@ Partial Public Class default_aspx
         ' otherwise appear next to the 36 by 42 px icon item.
         item.GroupSettings.OffsetY = -11
         item.GroupSettings.OffsetX = 1
-        Dim widthItem As Telerik.Web.UI.RadMenuItem = item
-        Dim size As System.Web.UI.WebControls.Unit = New System.Web.UI.WebControls.Unit(36.0, System.Web.UI.WebControls.UnitType.Pixel)
-        widthItem.Width = size
-        Dim heightItem As Telerik.Web.UI.RadMenuItem = item
-        size = New System.Web.UI.WebControls.Unit(42.0, System.Web.UI.WebControls.UnitType.Pixel)
-        heightItem.Height = size
+        item.Width = New System.Web.UI.WebControls.Unit(36.0, System.Web.UI.WebControls.UnitType.Pixel)
+        item.Height = New System.Web.UI.WebControls.Unit(42.0, System.Web.UI.WebControls.UnitType.Pixel)
         item.ImageUrl = "/images/nav-osc-white.png"
         ' These are set as raw attributes, so the inline style and onclick are rendered as
         ' written. The onclick returns false, so clicking the icon skips the item's default
@@ -645,16 +374,8 @@ Partial Public Class default_aspx
         CType(item, System.Web.UI.IAttributeAccessor).SetAttribute("onclick", "navMenuItemClicked('Passwords Home', 'V_RadMenu'); return false;")
         __BuildControl__control96(item.GroupSettings)
         __BuildControl__control97(item.Items)
-        Dim page As default_aspx = Me
-        Dim args(4) As Object
-        args(0) = item
-        args(1) = Nothing
-        args(2) = 83099
-        args(3) = 6645
-        args(4) = False
-        page.__PageInspector_SetTraceData(args)
-        result = item
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 83099, 6645, False})
+        Return item
     End Function
 
     ''' <summary>
@@ -671,7 +392,6 @@ Partial Public Class default_aspx
     ''' </summary>
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlRadMenu2() As Telerik.Web.UI.RadMenu
-        Dim result As Telerik.Web.UI.RadMenu
         Dim menu As Telerik.Web.UI.RadMenu = New Telerik.Web.UI.RadMenu()
         ' The page field is assigned before any configuration, so it refers to this same instance
         ' through every step below.
@@ -697,32 +417,15 @@ Partial Public Class default_aspx
         ' cover it.
         CType(menu, System.Web.UI.IAttributeAccessor).SetAttribute("Style", "z-index: 10; position: absolute;")
         __BuildControl__control94(menu.Items)
-        Dim page As default_aspx = Me
-        Dim args(4) As Object
-        args(0) = menu
-        args(1) = Nothing
-        args(2) = 82710
-        args(3) = 7140
-        args(4) = False
-        page.__PageInspector_SetTraceData(args)
-        result = menu
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {menu, Nothing, 82710, 7140, False})
+        Return menu
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control131() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                                ")
-        Dim page As default_aspx = Me
-        Dim args(4) As Object
-        args(0) = literal
-        args(1) = Nothing
-        args(2) = 89850
-        args(3) = 34
-        args(4) = True
-        page.__PageInspector_SetTraceData(args)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 89850, 34, True})
+        Return literal
     End Function
 
     ''' <summary>
@@ -731,7 +434,6 @@ Partial Public Class default_aspx
     ''' </summary>
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlPopOutMenu_Passwords() As System.Web.UI.HtmlControls.HtmlGenericControl
-        Dim result As System.Web.UI.HtmlControls.HtmlGenericControl
         Dim container As System.Web.UI.HtmlControls.HtmlGenericControl = New System.Web.UI.HtmlControls.HtmlGenericControl("div")
         ' The field is set at once, so the container can be reached through the field as well as
         ' by its ID.
@@ -742,59 +444,28 @@ Partial Public Class default_aspx
         ' sizing, the 10 px top padding and 1 px bottom border are added to it, making the strip
         ' 42 + 10 + 1 = 53 px tall unless a stylesheet changes box-sizing.
         CType(container, System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 100%; height: 42px; border-bottom: 1px solid #4a4b51; padding-top: 10px;")
-        Dim leadingLiteral As System.Web.UI.LiteralControl = __BuildControl__control93()
-        Dim menu As Telerik.Web.UI.RadMenu
-        Dim trailingLiteral As System.Web.UI.LiteralControl
         Dim parser As System.Web.UI.IParserAccessor = container
         ' The children render in the order they are added here: leading literal, then the menu,
         ' then the trailing literal.
-        parser.AddParsedSubObject(leadingLiteral)
-        menu = __BuildControlRadMenu2()
-        parser.AddParsedSubObject(menu)
-        trailingLiteral = __BuildControl__control131()
-        parser.AddParsedSubObject(trailingLiteral)
-        Dim page As default_aspx = Me
-        Dim args(4) As Object
-        args(0) = container
-        args(1) = Nothing
-        args(2) = 82514
-        args(3) = 7376
-        args(4) = False
-        page.__PageInspector_SetTraceData(args)
-        result = container
-        Return result
+        parser.AddParsedSubObject(__BuildControl__control93())
+        parser.AddParsedSubObject(__BuildControlRadMenu2())
+        parser.AddParsedSubObject(__BuildControl__control131())
+        Me.__PageInspector_SetTraceData(New Object() {container, Nothing, 82514, 7376, False})
+        Return container
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control132() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                           " & vbCrLf & "                                ")
-        Dim page As default_aspx = Me
-        Dim args(4) As Object
-        args(0) = literal
-        args(1) = Nothing
-        args(2) = 89890
-        args(3) = 63
-        args(4) = True
-        page.__PageInspector_SetTraceData(args)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 89890, 63, True})
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control133() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                                    ")
-        Dim page As default_aspx = Me
-        Dim args(4) As Object
-        args(0) = literal
-        args(1) = Nothing
-        args(2) = 90107
-        args(3) = 38
-        args(4) = True
-        page.__PageInspector_SetTraceData(args)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 90107, 38, True})
+        Return literal
     End Function
 
     ''' <summary>
@@ -814,35 +485,17 @@ Partial Public Class default_aspx
     ''' </summary>
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control140() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                                                             <div class=""vMenuTopItem"" style=""height: 42px; line-height: 42px;"">" & vbCrLf & "                                                                Tools" & vbCrLf & "                                                            </div>" & vbCrLf & "                                                            <img alt="""" src=""/images/menu_knob_left.png"" style=""float: left !important; margin-left: -8px !important; margin-top: -25px !important;"" />" & vbCrLf & "                                                             ")
         literal.TemplateControl = Me
-        Dim page As default_aspx = Me
-        Dim args(4) As Object
-        args(0) = literal
-        args(1) = Nothing
-        args(2) = 91180
-        args(3) = 533
-        args(4) = True
-        page.__PageInspector_SetTraceData(args)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 91180, 533, True})
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control142() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                                                                 Account Discovery" & vbCrLf & "                                                             ")
-        Dim page As default_aspx = Me
-        Dim args(4) As Object
-        args(0) = literal
-        args(1) = Nothing
-        args(2) = 91937
-        args(3) = 147
-        args(4) = True
-        page.__PageInspector_SetTraceData(args)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 91937, 147, True})
+        Return literal
     End Function
 End Class
 End Namespace

@@ -198,7 +198,7 @@ Partial Public Class default_aspx
 
         ' The flags arrive as a raw integer combination of WindowBehaviors. Changing the number
         ' changes which title-bar actions the popup allows.
-        __ctrl.Behaviors = CType(System.Enum.ToObject(GetType(Telerik.Web.UI.WindowBehaviors), 33), Telerik.Web.UI.WindowBehaviors)
+        __ctrl.Behaviors = CType(33, Telerik.Web.UI.WindowBehaviors)
 
         __ctrl.VisibleTitlebar = True
 
@@ -563,7 +563,7 @@ Partial Public Class default_aspx
 
         ' This goes through the attribute accessor as a string, not through a typed property. If
         ' the timeout changes, keep this value in step with the 3600 on RadScriptManager1.
-        CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("AsyncPostBackTimeout", System.Convert.ToString("3600"))
+        CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("AsyncPostBackTimeout", "3600")
 
         Me.__BuildControl__control17(__ctrl.AjaxSettings)
 

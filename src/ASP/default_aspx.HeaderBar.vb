@@ -108,10 +108,9 @@ Namespace ASP
             Dim tab As New Telerik.Web.UI.RadTab()
             tab.ApplyStyleSheetSkin(Me)
             tab.Text = "HOSTS"
-            Dim tabFont As FontInfo = DirectCast(tab, WebControl).Font
             ' HOSTS and ADMINISTRATION are set to 9pt. PASSWORDS has no size set and uses the
             ' skin's font size.
-            tabFont.Size = New FontUnit(New Unit(9.0, UnitType.Point))
+            tab.Font.Size = New FontUnit(New Unit(9.0, UnitType.Point))
             Me.__PageInspector_SetTraceData(New Object() {tab, Nothing, 80335, 60, False})
             Return tab
         End Function
@@ -121,11 +120,10 @@ Namespace ASP
             Dim tab As New Telerik.Web.UI.RadTab()
             tab.ApplyStyleSheetSkin(Me)
             tab.Text = "ADMINISTRATION"
-            Dim tabFont As FontInfo = DirectCast(tab, WebControl).Font
-            tabFont.Size = New FontUnit(New Unit(9.0, UnitType.Point))
+            tab.Font.Size = New FontUnit(New Unit(9.0, UnitType.Point))
             ' The administration tab starts hidden and stays out of the strip unless Visible is
             ' set to True later in the request.
-            DirectCast(tab, Telerik.Web.UI.ControlItem).Visible = False
+            tab.Visible = False
             Me.__PageInspector_SetTraceData(New Object() {tab, Nothing, 80449, 85, False})
             Return tab
         End Function
@@ -155,11 +153,11 @@ Namespace ASP
             strip.Orientation = Telerik.Web.UI.TabStripOrientation.HorizontalTop
             ' The 400px width has to hold all visible tabs, including ADMINISTRATION when it is
             ' shown.
-            DirectCast(strip, Telerik.Web.UI.RadDataBoundControl).Width = New Unit(400.0, UnitType.Pixel)
+            strip.Width = New Unit(400.0, UnitType.Pixel)
             ' Index 0 matches the PASSWORDS tab, which is also built with Selected = True. Keep
             ' both pointing at the same tab.
             strip.SelectedIndex = 0
-            DirectCast(strip, Telerik.Web.UI.RadDataBoundControl).Skin = "Bootstrap"
+            strip.Skin = "Bootstrap"
             ' Tab clicks do not trigger page validation, so invalid input elsewhere cannot block
             ' switching tabs.
             strip.CausesValidation = False

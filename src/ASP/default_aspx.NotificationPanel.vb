@@ -12,7 +12,7 @@ Namespace ASP
             Dim __ctrl3 As System.Web.UI.LiteralControl
             Dim __ctrl4 As System.Web.UI.HtmlControls.HtmlGenericControl
             Dim __ctrl5 As System.Web.UI.LiteralControl
-            Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+            Dim __parser As System.Web.UI.IParserAccessor = __ctrl
             ' Children are added in render order. Swapping these calls moves the wrapper and
             ' content blocks around in the output.
             __parser.AddParsedSubObject(__ctrl1)
@@ -89,8 +89,7 @@ Namespace ASP
             __ctrl.TemplateControl = Me
             __ctrl.ApplyStyleSheetSkin(Me)
             __ctrl.ID = "NotificationImage"
-            Dim __unit As System.Web.UI.WebControls.Unit = New System.Web.UI.WebControls.Unit(0R, System.Web.UI.WebControls.UnitType.Pixel)
-            __ctrl.BorderWidth = __unit
+            __ctrl.BorderWidth = New System.Web.UI.WebControls.Unit(0R, System.Web.UI.WebControls.UnitType.Pixel)
             CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "margin-top: 3px; width: 16px; height: 16px; margin-right: 7px;")
             ' The handler runs when the item is data-bound, not when the control is built, so
             ' ImageUrl is empty until binding.
@@ -172,18 +171,15 @@ Namespace ASP
             __ctrl.TemplateControl = Me
             __ctrl.ApplyStyleSheetSkin(Me)
             __ctrl.ID = "ClearNotificationButton"
-            Dim __unit As System.Web.UI.WebControls.Unit = New System.Web.UI.WebControls.Unit(0R, System.Web.UI.WebControls.UnitType.Pixel)
-            __ctrl.BorderWidth = __unit
+            __ctrl.BorderWidth = New System.Web.UI.WebControls.Unit(0R, System.Web.UI.WebControls.UnitType.Pixel)
             ' Validation is turned off so that dismissing a notification is never blocked by page
             ' validators.
             __ctrl.CausesValidation = False
             ' The root-relative path resolves against the site root, not the application root, so
             ' the image is found only when the application runs at the site root.
             __ctrl.ImageUrl = "/images/white-close-16.png"
-            __unit = New System.Web.UI.WebControls.Unit(10R, System.Web.UI.WebControls.UnitType.Pixel)
-            __ctrl.Width = __unit
-            __unit = New System.Web.UI.WebControls.Unit(10R, System.Web.UI.WebControls.UnitType.Pixel)
-            __ctrl.Height = __unit
+            __ctrl.Width = New System.Web.UI.WebControls.Unit(10R, System.Web.UI.WebControls.UnitType.Pixel)
+            __ctrl.Height = New System.Web.UI.WebControls.Unit(10R, System.Web.UI.WebControls.UnitType.Pixel)
             CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("Style", "border: none;")
             ' The title gives the close icon a hover tooltip, since the button has no visible
             ' text.
@@ -229,7 +225,7 @@ Namespace ASP
             Dim __ctrl5 As System.Web.UI.LiteralControl
             Dim __ctrl6 As System.Web.UI.WebControls.ImageButton
             Dim __ctrl7, __ctrl8 As System.Web.UI.LiteralControl
-            Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+            Dim __parser As System.Web.UI.IParserAccessor = __ctrl
             __parser.AddParsedSubObject(__ctrl1)
             __ctrl2 = Me.__BuildControl__control240()
             __parser.AddParsedSubObject(__ctrl2)
@@ -290,12 +286,10 @@ Namespace ASP
             Dim __parser As System.Web.UI.IParserAccessor
             ' Width and height are 100 percent of the containing element, so the panel sizes to
             ' whatever wraps it.
-            Dim __unit As System.Web.UI.WebControls.Unit = New System.Web.UI.WebControls.Unit(100R, System.Web.UI.WebControls.UnitType.Percentage)
-            CType(__ctrl, System.Web.UI.WebControls.WebControl).Width = __unit
-            __unit = New System.Web.UI.WebControls.Unit(100R, System.Web.UI.WebControls.UnitType.Percentage)
-            CType(__ctrl, System.Web.UI.WebControls.WebControl).Height = __unit
+            __ctrl.Width = New System.Web.UI.WebControls.Unit(100R, System.Web.UI.WebControls.UnitType.Percentage)
+            __ctrl.Height = New System.Web.UI.WebControls.Unit(100R, System.Web.UI.WebControls.UnitType.Percentage)
             __ctrl1 = Me.__BuildControl__control236()
-            __parser = CType(__ctrl, System.Web.UI.IParserAccessor)
+            __parser = __ctrl
             ' Order in this panel is header markup, Clear All, content opener, list, closing
             ' markup. Moving the list or button outside this sequence breaks the div nesting.
             __parser.AddParsedSubObject(__ctrl1)

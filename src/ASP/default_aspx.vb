@@ -192,7 +192,7 @@ Namespace ASP
             ' No render delegate is set, so this block renders only the child controls it is
             ' given.
             Me.TrackCodeUsage1 = codeBlock
-            DirectCast(codeBlock, Control).ID = "TrackCodeUsage1"
+            codeBlock.ID = "TrackCodeUsage1"
             Me.__PageInspector_SetTraceData(New Object() {codeBlock, Nothing, 1248, 81, False})
             Return codeBlock
         End Function
@@ -201,11 +201,11 @@ Namespace ASP
         Private Function __BuildControlRadCodeBlock1() As RadCodeBlock
             Dim codeBlock As RadCodeBlock = New RadCodeBlock()
             Me.RadCodeBlock1 = codeBlock
-            DirectCast(codeBlock, Control).ID = "RadCodeBlock1"
+            codeBlock.ID = "RadCodeBlock1"
             ' The block's content is written by __RenderRadCodeBlock1 rather than by child
             ' controls. This lets inline code run inside the head without blocking other controls
             ' from changing the head's Controls collection.
-            DirectCast(codeBlock, Control).SetRenderMethodDelegate(New RenderMethod(AddressOf __RenderRadCodeBlock1))
+            codeBlock.SetRenderMethodDelegate(New RenderMethod(AddressOf __RenderRadCodeBlock1))
             Me.__PageInspector_SetTraceData(New Object() {codeBlock, Nothing, 1363, 68733, False})
             Return codeBlock
         End Function
